@@ -28,12 +28,13 @@ Public Class FROCIHLLOTest
       Dim asTitoli() As String = {"Annata", "Perc. Annata", "Serie Fascetta", "Num.Fascetta.iniz", "Num.Fascetta.fine", "Data Certificazione DOP", "Num. Certificazione DOP"}
       Dim frm As New SytaVan.FROCIHLLO
       frm.InitializeComponent()
-      Assert.Equal(asCampi, frm.grvZoom.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.DataPropertyName))
-      Assert.Equal(asTitoli, frm.grvZoom.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.HeaderText))
-      Assert.All(frm.grvZoom.Columns.Cast(Of DataGridViewColumn), Sub(c)
-                                                                    Assert.False(c.ReadOnly)
-                                                                    Assert.Equal(DataGridViewColumnSortMode.NotSortable, c.SortMode)
-                                                                 End Sub)
+      Dim aColonne As List(Of DataGridViewColumn) = frm.grvZoom.Columns.Cast(Of DataGridViewColumn).ToList()
+      Assert.Equal(asCampi, aColonne.Select(Function(c) c.DataPropertyName))
+      Assert.Equal(asTitoli, aColonne.Select(Function(c) c.HeaderText))
+      Assert.All(aColonne, Sub(c)
+                              Assert.False(c.ReadOnly)
+                              Assert.Equal(DataGridViewColumnSortMode.NotSortable, c.SortMode)
+                           End Sub)
    End Sub
 
    <Fact>
