@@ -8,7 +8,7 @@ Public Class FROCIHLLO
          .InitControlsBeginEndInit(Me, False)
 
          Try
-#Region " Properites per campi aggiuntivi large-use "
+#Region " Properties per campi aggiuntivi "
             ' Vintage is a whole year: format "0", 4 digits, 0 to 9999.
             Me.alo_hhannata.NTSSetParamNUM(oMenu, "Annata", "0", 4, 0, 9999)
             ' Percentage is limited to 0 to 100 and shown in the amount format.
